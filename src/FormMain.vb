@@ -154,7 +154,7 @@ Partial Public Class FormMain
         Clipboard.SetDataObject(TempString, True)
     End Sub
 
-    Private Sub ComboBoxRFLatitude_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxRFLatitude.TextChanged
+    Private Sub ComboBoxRFLatitude_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxRFLatitude.TextChanged, ComboBoxRFLatitude.SelectedIndexChanged
         ConvertToRF()
     End Sub
 
